@@ -91,6 +91,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "Form1"
+        Me.ShowInTaskbar = False
         Me.Text = "화면 꺼지지 마!"
         Me.ContextMenuStrip1.ResumeLayout(False)
         Me.ResumeLayout(False)
